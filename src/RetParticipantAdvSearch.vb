@@ -1,0 +1,278 @@
+Imports System.Runtime.Serialization
+Imports TALMEBEX.Services.Base.BusinessObjects
+
+''' <summary>
+''' Represents an participant advance search
+''' </summary>
+
+<DataContractAttribute()> _
+Public Class RetParticipantAdvSearch
+    Inherits WICBusinessObject
+
+    ''' <summary>
+    ''' These members match RetParticipantSimpleSearch name for name and type for type, except
+    ''' ResultCount. A rename in one class does not carry over to the other, so the two result
+    ''' shapes drift apart unless both are changed.
+    ''' </summary>
+    Private BirthDtField As Nullable(Of Date)
+    ''' <summary>
+    ''' This Nullable Boolean has three states. Nothing must be handled apart from False.
+    ''' </summary>
+    Private DoNotCallInField As Nullable(Of Boolean)
+    ''' <summary>
+    ''' This is a Short, so it only holds -32,768 to 32,767. An agency value above 32,767 cannot
+    ''' be held here.
+    ''' </summary>
+    Private FFAgencyIDField As Nullable(Of Short)
+    ''' <summary>
+    ''' The IDs are nullable and may be absent on a row. Check HasValue before using one to look
+    ''' up a clinic, family or member.
+    ''' </summary>
+    Private FFClinicIDField As Nullable(Of Integer)
+    Private FFFamilyIDField As Nullable(Of Integer)
+    Private FFMemberIDField As Nullable(Of Integer)
+    Private FirstNameField As String
+    ''' <summary>
+    ''' The area code and the number travel as separate strings and must be joined for display
+    ''' or matching.
+    ''' </summary>
+    Private HomePhoneAreaCdField As String
+    Private HomePhoneNrField As String
+    Private LastNameField As String
+    Private LastNameSuffixField As String
+    Private MiddleNameField As String
+    Private ParentGuardian2InField As Nullable(Of Boolean)
+    Private ParticipantTypeCdField As String
+    ''' <summary>
+    ''' ResultCount is carried on every row, not on a wrapper. It is nullable, so reading .Value
+    ''' when the service sent nothing throws InvalidOperationException.
+    ''' </summary>
+    Private ResultCountField As Nullable(Of Integer)
+    Private WICStatusCdField As String
+    ''' <summary>
+    ''' The ZIP code is a String to keep leading zeros. "02134" as an Integer would become 2134.
+    ''' </summary>
+    Private ZipCodeField As String
+
+    ''' <summary>
+    ''' Gets or sets the BirthDt value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property BirthDt() As Nullable(Of Date)
+        Get
+            Return Me.BirthDtField
+        End Get
+        Set(ByVal value As Nullable(Of Date))
+            Me.BirthDtField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the DoNotCallIn value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property DoNotCallIn() As Nullable(Of Boolean)
+        Get
+            Return Me.DoNotCallInField
+        End Get
+        Set(ByVal value As Nullable(Of Boolean))
+            Me.DoNotCallInField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the FFAgencyID value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property FFAgencyID() As Nullable(Of Short)
+        Get
+            Return Me.FFAgencyIDField
+        End Get
+        Set(ByVal value As Nullable(Of Short))
+            Me.FFAgencyIDField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the FFClinicID value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property FFClinicID() As Nullable(Of Integer)
+        Get
+            Return Me.FFClinicIDField
+        End Get
+        Set(ByVal value As Nullable(Of Integer))
+            Me.FFClinicIDField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the FFFamilyID value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property FFFamilyID() As Nullable(Of Integer)
+        Get
+            Return Me.FFFamilyIDField
+        End Get
+        Set(ByVal value As Nullable(Of Integer))
+            Me.FFFamilyIDField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the FFMemberID value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property FFMemberID() As Nullable(Of Integer)
+        Get
+            Return Me.FFMemberIDField
+        End Get
+        Set(ByVal value As Nullable(Of Integer))
+            Me.FFMemberIDField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the FirstName value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property FirstName() As String
+        Get
+            Return Me.FirstNameField
+        End Get
+        Set(ByVal value As String)
+            Me.FirstNameField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the HomePhoneAreaCd value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property HomePhoneAreaCd() As String
+        Get
+            Return Me.HomePhoneAreaCdField
+        End Get
+        Set(ByVal value As String)
+            Me.HomePhoneAreaCdField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the HomePhoneNr value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property HomePhoneNr() As String
+        Get
+            Return Me.HomePhoneNrField
+        End Get
+        Set(ByVal value As String)
+            Me.HomePhoneNrField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the LastName value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property LastName() As String
+        Get
+            Return Me.LastNameField
+        End Get
+        Set(ByVal value As String)
+            Me.LastNameField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the LastNameSuffix value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property LastNameSuffix() As String
+        Get
+            Return Me.LastNameSuffixField
+        End Get
+        Set(ByVal value As String)
+            Me.LastNameSuffixField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the MiddleName value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property MiddleName() As String
+        Get
+            Return Me.MiddleNameField
+        End Get
+        Set(ByVal value As String)
+            Me.MiddleNameField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the ParentGuardian2In value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property ParentGuardian2In() As Nullable(Of Boolean)
+        Get
+            Return Me.ParentGuardian2InField
+        End Get
+        Set(ByVal value As Nullable(Of Boolean))
+            Me.ParentGuardian2InField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the ParticipantTypeCd value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property ParticipantTypeCd() As String
+        Get
+            Return Me.ParticipantTypeCdField
+        End Get
+        Set(ByVal value As String)
+            Me.ParticipantTypeCdField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the ResultCount value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property ResultCount() As Nullable(Of Integer)
+        Get
+            Return Me.ResultCountField
+        End Get
+        Set(ByVal value As Nullable(Of Integer))
+            Me.ResultCountField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the WICStatusCd value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property WICStatusCd() As String
+        Get
+            Return Me.WICStatusCdField
+        End Get
+        Set(ByVal value As String)
+            Me.WICStatusCdField = value
+        End Set
+    End Property
+
+    ''' <summary>
+    ''' Gets or sets the ZipCode value.
+    ''' </summary>
+    <DataMemberAttribute()> _
+    Public Property ZipCode() As String
+        Get
+            Return Me.ZipCodeField
+        End Get
+        Set(ByVal value As String)
+            Me.ZipCodeField = value
+        End Set
+    End Property
+
+End Class
