@@ -90,9 +90,9 @@ Public Class ClinicProxyService
                 ' MessageBox.Show returns a DialogResult, and it is stored here in a MsgBoxResult.
                 ' Retry is 4 and Cancel is 2 in both enumerations, so the caller's comparison with
                 ' MsgBoxResult.Retry sees the button that was pressed.
-                retval = MessageBox.Show("The workstation or application cannot communicate with the server." + Constants.vbCrLf + _
-                  "When the connectivity problem has been resolved, press Retry;" + Constants.vbCrLf + _
-                  "otherwise, press Cancel to close the application." + Constants.vbCrLf + Constants.vbCrLf + _
+                retval = MessageBox.Show("The workstation or application cannot communicate with the server." + vbCrLf + _
+                  "When the connectivity problem has been resolved, press Retry;" + vbCrLf + _
+                  "otherwise, press Cancel to close the application." + vbCrLf + vbCrLf + _
                   "Reason: " & reason, "Connectivity Problem", MessageBoxButtons.RetryCancel, MessageBoxIcon.Question)
             Else
                 ' Without a WorkItem there is nobody to ask, so the call is retried without a
@@ -120,9 +120,9 @@ Public Class ClinicProxyService
                 If (showMessageBox) Then
                     ' The same value mapping as in the overload above applies here: the dialog's
                     ' Retry and Cancel line up with MsgBoxResult.Retry and MsgBoxResult.Cancel.
-                    retval = MessageBox.Show("The request has been timed out, " + Constants.vbCrLf + _
-                                           "press Retry to initiate the request again or Cancel to close the application" + Constants.vbCrLf + _
-                                           Constants.vbCrLf + "Reason: " + Constants.vbCrLf + ex.Message, "Request Timeout", MessageBoxButtons.RetryCancel, MessageBoxIcon.Question)
+                    retval = MessageBox.Show("The request has been timed out, " + vbCrLf + _
+                                           "press Retry to initiate the request again or Cancel to close the application" + vbCrLf + _
+                                           vbCrLf + "Reason: " + vbCrLf + ex.Message, "Request Timeout", MessageBoxButtons.RetryCancel, MessageBoxIcon.Question)
                 Else
                     retval = MsgBoxResult.Retry
                 End If
@@ -155,9 +155,9 @@ Public Class ClinicProxyService
     ''' </summary>
     Private Sub ReThrowException(ByVal ex As FaultException(Of TALMEBEXServiceException))
         If ex.Detail IsNot Nothing Then
-            Dim exMessage As String = ex.Message & Constants.vbCrLf & ex.Detail.Message
+            Dim exMessage As String = ex.Message & vbCrLf & ex.Detail.Message
             For Each detailEx As String In ex.Detail.Exceptions
-                exMessage &= Constants.vbCrLf & detailEx
+                exMessage &= vbCrLf & detailEx
             Next
             ' Caps the message at 2000 characters. For example, a combined message of 2300
             ' characters keeps characters 0 to 1999 and drops the last 300, which are usually the
@@ -1232,7 +1232,7 @@ Public Class ClinicProxyService
             ' application's product version. This is repeated on every attempt, including retries.
             If Not _isConnected Then
                 entity.Disconnected = True
-                entity.Version = Application.ProductVersion
+                entity.Version = System.Windows.Forms.Application.ProductVersion
             End If
             ' The session id is copied into the entity on every attempt, so a retry after a login
             ' carries the current session. Without a WorkItem, the entity keeps whatever SessionID
@@ -1347,7 +1347,7 @@ Public Class ClinicProxyService
         Try
             If Not _isConnected Then
                 entity.Disconnected = True
-                entity.Version = Application.ProductVersion
+                entity.Version = System.Windows.Forms.Application.ProductVersion
             End If
             If _workitem IsNot Nothing AndAlso _workitem.Items.Contains("SessionID") Then
                 Dim sessionId As Guid = DirectCast(_workitem.Items.Get("SessionID"), Guid)
@@ -1791,7 +1791,7 @@ Public Class ClinicProxyService
         Try
             If Not _isConnected Then
                 entity.Disconnected = True
-                entity.Version = Application.ProductVersion
+                entity.Version = System.Windows.Forms.Application.ProductVersion
             End If
             If _workitem IsNot Nothing AndAlso _workitem.Items.Contains("SessionID") Then
                 Dim sessionId As Guid = DirectCast(_workitem.Items.Get("SessionID"), Guid)
@@ -1886,7 +1886,7 @@ Public Class ClinicProxyService
         Try
             If Not _isConnected Then
                 entity.Disconnected = True
-                entity.Version = Application.ProductVersion
+                entity.Version = System.Windows.Forms.Application.ProductVersion
             End If
             If _workitem IsNot Nothing AndAlso _workitem.Items.Contains("SessionID") Then
                 Dim sessionId As Guid = DirectCast(_workitem.Items.Get("SessionID"), Guid)
