@@ -13,8 +13,10 @@ Public Class SignInStandIn
     End Sub
 
     Public Sub Authenticate() Implements IAuthenticationService.Authenticate
+        ' Both items are boxed values. Visual Basic copies a boxed value passed as Object, so each is
+        ' passed as ValueType for the WorkItem to find that very object.
         For Each id As String In New String() {"SessionID", "SetForLoginAgain"}
-            If _rootWorkItem.Items.Contains(id) Then _rootWorkItem.Items.Remove(_rootWorkItem.Items.Get(id))
+            If _rootWorkItem.Items.Contains(id) Then _rootWorkItem.Items.Remove(DirectCast(_rootWorkItem.Items.Get(id), ValueType))
         Next
         _rootWorkItem.Items.Add(Guid.NewGuid(), "SessionID")
     End Sub

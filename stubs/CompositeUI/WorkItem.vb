@@ -23,7 +23,7 @@ Namespace Global.Microsoft.Practices.CompositeUI
     Public Class WorkItemItems
         Private ReadOnly _items As New Dictionary(Of String, Object)
 
-        Public Sub Add(ByVal item As Object, ByVal id As String)
+        Public Sub Add(Of TItem)(ByVal item As TItem, ByVal id As String)
             If _items.ContainsKey(id) Then
                 Throw New ArgumentException("An item with id '" & id & "' is already in the WorkItem.", "id")
             End If
@@ -40,10 +40,13 @@ Namespace Global.Microsoft.Practices.CompositeUI
             Return item
         End Function
 
-        ''' <summary>Removes that very object, compared by reference, under whatever id it has.</summary>
-        Public Sub Remove(ByVal item As Object)
+        ''' <summary>
+        ''' Removes that very object, compared by reference, under whatever id it has. Generic, so that
+        ''' a boxed value passed in as ValueType is not copied on the way, as an Object argument is.
+        ''' </summary>
+        Public Sub Remove(Of TItem)(ByVal item As TItem)
             For Each pair In _items
-                If pair.Value Is item Then
+                If pair.Value Is DirectCast(item, Object) Then
                     _items.Remove(pair.Key)
                     Return
                 End If
