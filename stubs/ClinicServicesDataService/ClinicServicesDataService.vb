@@ -138,7 +138,7 @@ Partial Public Class ClinicServicesDataService
     ''' <summary>The source rows of every saved family: one per participant, or per member without one.</summary>
     Private Function Sources() As List(Of Source)
         Dim result As New List(Of Source)
-        For Each family As BenefitFamily In _families.Values.SelectMany(Function(d) Items(d.BenefitFamilyList))
+        For Each family As BenefitFamily In StoredFamilies()
             For Each member As FamilyMember In Items(family.FamilyMemberList)
                 Dim participants As Participant() = Items(member.ParticipantList)
                 If participants.Length = 0 Then participants = New Participant() {Nothing}
@@ -169,6 +169,11 @@ Partial Public Class ClinicServicesDataService
             Next
         Next
         Return result
+    End Function
+
+    ''' <summary>The family rows of every saved dataset.</summary>
+    Private Function StoredFamilies() As IEnumerable(Of BenefitFamily)
+        Return _families.Values.SelectMany(Function(d) Items(d.BenefitFamilyList))
     End Function
 
     Private Function StoredFamily(ByVal familyId As Guid) As BenefitFamilyDatasetEntity
@@ -238,14 +243,14 @@ Partial Public Class ClinicServicesDataService
 
     Public Function GetScannedDocument(ByVal sessionId As Guid, ByVal id As Guid) As ScannedDocumentDatasetEntity Implements IClinicServicesDataService.GetScannedDocument
         CheckSession(sessionId)
-        Dim document = _families.Values.SelectMany(Function(d) Items(d.BenefitFamilyList)).SelectMany(Function(f) Items(f.ScannedDocumentList)).FirstOrDefault(Function(s) s.ID = id)
+        Dim document = StoredFamilies().SelectMany(Function(f) Items(f.ScannedDocumentList)).FirstOrDefault(Function(s) s.ID = id)
         If document Is Nothing Then Throw NotFound("Scanned document", id)
         Return New ScannedDocumentDatasetEntity() With {.ScannedDocumentList = New ScannedDocument() {document}, .SessionID = sessionId}
     End Function
 
     Public Function GetClinicIdByEconmicUnitNumber(ByVal sessionId As Guid, ByVal economicUnitNumber As Long) As Guid? Implements IClinicServicesDataService.GetClinicIdByEconmicUnitNumber
         CheckSession(sessionId)
-        Dim family = _families.Values.SelectMany(Function(d) Items(d.BenefitFamilyList)).FirstOrDefault(Function(f) Items(f.IncomeFamilyList).Any(Function(i) i.EconomicUnitNr = economicUnitNumber))
+        Dim family = StoredFamilies().FirstOrDefault(Function(f) Items(f.IncomeFamilyList).Any(Function(i) i.EconomicUnitNr = economicUnitNumber))
         Dim clinic = If(family Is Nothing, Nothing, Items(family.FamilyClinicList).FirstOrDefault())
         Return If(clinic Is Nothing, New Guid?(), clinic.Cln_ID)
     End Function
@@ -253,7 +258,7 @@ Partial Public Class ClinicServicesDataService
     Public Function GetBenefitsAvailable(ByVal sessionId As Guid, ByVal LA_ID As Guid?, ByVal clinicID As Guid?, ByVal stfpID As Guid?, ByVal economicUnitNumber As String) As BenefitsAvailableDataSetEntity Implements IClinicServicesDataService.GetBenefitsAvailable
         CheckSession(sessionId)
         Dim rows As New List(Of BenefitsAvailable)
-        For Each family As BenefitFamily In _families.Values.SelectMany(Function(d) Items(d.BenefitFamilyList))
+        For Each family As BenefitFamily In StoredFamilies()
             For Each income As IncomeFamily In Items(family.IncomeFamilyList)
                 Dim source As New Source() With {.Family = family}
                 source.Add("ActiveCardNumber", income.CardNr)
@@ -386,7 +391,7 @@ Partial Public Class ClinicServicesDataService
     Public Sub BFPCAssignment(ByVal sesionId As Guid, ByVal BFPCAssignments() As Global.TALMEBEX.Services.ClinicServices.BusinessObjects.BFPCAssignment, ByVal StfpId As Guid) Implements IClinicServicesDataService.BFPCAssignment
         CheckSession(sesionId)
         For Each assignment In Items(BFPCAssignments)
-            For Each family As BenefitFamily In _families.Values.SelectMany(Function(d) Items(d.BenefitFamilyList)).Where(Function(f) f.ID = assignment.BFam_ID)
+            For Each family As BenefitFamily In StoredFamilies().Where(Function(f) f.ID = assignment.BFam_ID)
                 family.BFPC_ID = assignment.BFPC_ID
                 family.ModifyStfpID = StfpId
             Next
