@@ -1,3 +1,4 @@
+Imports System.ServiceModel.Description
 Imports TALMEBEX.ClinicProxyService
 Imports TALMEBEX.Services.ClinicServices.BusinessObjects
 Imports Xunit
@@ -103,6 +104,8 @@ Public Class JobTests
 
         Assert.Equal({7002D}, _proxy.GetEBTCardByCardNumber(7002D).EBTCardList.Select(Function(c) c.CardNr))
         Assert.Equal({7001D, 7003D}, _proxy.GetEBTCardByCardNumber(7001D, 7003D).EBTCardList.Select(Function(c) c.CardNr).OrderBy(Function(n) n))
+        ' Both overloads stand in the module's own service contract, each as an operation of its own.
+        Assert.Equal(2, ContractDescription.GetContract(GetType(IClinicProxyService)).Operations.Where(Function(o) o.SyncMethod.Name = "GetEBTCardByCardNumber").Count())
     End Sub
 
     <Fact>

@@ -41,7 +41,7 @@ Namespace Global.TALMEBEX.ClinicProxyService
         <OperationContract()> _
         Function GetEBTCardByCardNumber(ByVal cardNumber As Decimal) As EBTCardDataSetEntity
 
-        <OperationContract()> _
+        <OperationContract(Name:="GetEBTCardByCardNumbers")> _
         Function GetEBTCardByCardNumber(ByVal cardNumber1 As Decimal, ByVal cardNumber2 As Decimal) As EBTCardDataSetEntity
 
         <OperationContract()> _
