@@ -1,3 +1,4 @@
+Imports System.ServiceModel
 Imports System.ServiceModel.Description
 Imports TALMEBEX.ClinicProxyService
 Imports TALMEBEX.Services.ClinicServices.BusinessObjects
@@ -8,6 +9,16 @@ Imports Xunit
 Public Class JobTests
 
     Private ReadOnly _proxy As IClinicProxyService = LoadModule()
+    Private ReadOnly _service As ServiceFixture
+
+    Public Sub New(ByVal service As ServiceFixture)
+        _service = service
+    End Sub
+
+    ''' <summary>Without a WorkItem nobody is asked: a lost connection is retried quietly, then reported.</summary>
+    Private Sub AssertReportedWithoutAWorkItem(ByVal save As Action(Of ClinicProxyService))
+        _service.WhileConnectedIsDown(Sub() Assert.Throws(Of EndpointNotFoundException)(Sub() save(New ClinicProxyService())))
+    End Sub
 
     Private Function Saved(ByVal FFFamilyId As Integer, ByVal ParamArray names As String()) As BenefitFamilyDatasetEntity
         Return _proxy.SaveBenefitFamily(NewFamily(FFFamilyId, names), False, False, False)
@@ -54,6 +65,7 @@ Public Class JobTests
         Dim members = result.BenefitFamilyList(0).FamilyMemberList
         Assert.Equal({"Gus", "Fay"}, members.Select(Function(m) m.FirstName))
         Assert.Equal(target.FamilyId, members(1).BFam_ID)
+        AssertReportedWithoutAWorkItem(Sub(proxy) proxy.RetrieveParticipants(target, "20031", Guid.NewGuid(), False, False, False))
     End Sub
 
     <Fact>
@@ -72,6 +84,8 @@ Public Class JobTests
         Assert.Equal({2}, _proxy.GetRosterFamilyIds(clinic).ClinicRosterFamilyList.Select(Function(r) r.FFFamilyID.Value))
         Assert.Equal({11}, _proxy.GetRosterMemberIds(clinic).ClinicRosterMemberList.Select(Function(r) r.FFMemberID))
         Assert.Empty(_proxy.GetRosterFamilyIds(Guid.NewGuid()).ClinicRosterFamilyList)
+        AssertReportedWithoutAWorkItem(Sub(proxy) proxy.SaveRosterFamilyIds(clinic, New FamilyRosterDatasetEntity()))
+        AssertReportedWithoutAWorkItem(Sub(proxy) proxy.SaveRosterMemberIds(clinic, New MemberRosterDatasetEntity()))
     End Sub
 
     <Fact>
@@ -117,6 +131,7 @@ Public Class JobTests
         Dim found = _proxy.GetManualFIByFINumbers("M100, M300").FIList
 
         Assert.Equal({"M100", "M300"}, found.Select(Function(f) f.FI_Nr).OrderBy(Function(n) n))
+        AssertReportedWithoutAWorkItem(Sub(proxy) proxy.ManualFIUpdate(New ManualFIDataSetEntity()))
     End Sub
 
     Private Function SavedWithIncome(ByVal FFFamilyId As Integer, ByVal economicUnit As Long, ByVal clinic As Guid) As BenefitFamilyDatasetEntity

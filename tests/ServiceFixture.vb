@@ -25,13 +25,24 @@ End Class
 Public Class ServiceFixture
     Implements IDisposable
 
+    Private ReadOnly _connected As New FaultingService()
     Private ReadOnly _hosts As ServiceHost() = {
-        Program.Start(New FaultingService(), AddressOf_("ClinicServicesDataServiceEndPoint")),
+        Program.Start(_connected, AddressOf_("ClinicServicesDataServiceEndPoint")),
         Program.Start(New ClinicServicesDataService(), AddressOf_("ClinicServicesDataServiceLocalEndPoint"))}
 
     Private Shared Function AddressOf_(ByVal endpointName As String) As String
         Return New ClinicServicesDataServiceClient(endpointName).Endpoint.Address.Uri.ToString()
     End Function
+
+    ''' <summary>Runs the action while the connected endpoint is closed, then opens it again.</summary>
+    Public Sub WhileConnectedIsDown(ByVal action As Action)
+        _hosts(0).Close()
+        Try
+            action()
+        Finally
+            _hosts(0) = Program.Start(_connected, AddressOf_("ClinicServicesDataServiceEndPoint"))
+        End Try
+    End Sub
 
     Public Sub Dispose() Implements IDisposable.Dispose
         For Each host As ServiceHost In _hosts

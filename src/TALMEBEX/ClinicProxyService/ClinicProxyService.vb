@@ -97,7 +97,8 @@ Public Class ClinicProxyService
             Else
                 ' Without a WorkItem there is nobody to ask, so the call is retried without a
                 ' prompt. SaveBenefitFamily, SaveCertificationSnapshot and SaveEBTCard count these
-                ' retries and wait 60 seconds between them. The other callers retry at once.
+                ' retries and wait 60 seconds between them; RetrieveParticipants, the roster saves
+                ' and ManualFIUpdate count them and retry at once. Each rethrows after ten.
                 retval = MsgBoxResult.Retry
             End If
         Else
@@ -1338,8 +1339,8 @@ Public Class ClinicProxyService
     ''' <summary>
     ''' Sends the family entity with FFMemberIds and StfpId, and returns the entity the service
     ''' sends back in place of the one passed in. Offline stamping and session handling are as in
-    ''' SaveBenefitFamily. Connectivity retries are immediate and uncounted, even without a
-    ''' WorkItem.
+    ''' SaveBenefitFamily. Connectivity retries are immediate; without a WorkItem they are counted,
+    ''' and the error is rethrown after ten.
     ''' </summary>
     Public Function RetrieveParticipants(ByVal entity As BenefitFamilyDatasetEntity, ByVal FFMemberIds As String, ByVal StfpId As Guid, ByVal isEBTState As Boolean, ByVal isMergeUtility As Boolean, ByVal isFarmersMarketState As Boolean) As BenefitFamilyDatasetEntity Implements IClinicProxyService.RetrieveParticipants
         Dim client As New ClinicServicesDataServiceClient(_endPoint)
@@ -1410,6 +1411,13 @@ Public Class ClinicProxyService
             Dim answer As MsgBoxResult = ReThrowException(ex)
             If Not answer.Equals(Nothing) Then
                 If answer.Equals(MsgBoxResult.Retry) Then
+                    If _workitem Is Nothing Then
+                        _timesTried += 1
+                        If _timesTried > 10 Then
+                            _timesTried = 0
+                            Throw
+                        End If
+                    End If
                     entity = RetrieveParticipants(entity, FFMemberIds, StfpId, isEBTState, isMergeUtility, isFarmersMarketState)
                 Else
                     CloseApplication()
@@ -1421,8 +1429,8 @@ Public Class ClinicProxyService
 
     ''' <summary>
     ''' The session id is carried only in entity.SessionID; clinicId and the entity are the only
-    ''' arguments sent. No offline stamping is done here. Connectivity retries are immediate and
-    ''' uncounted.
+    ''' arguments sent. No offline stamping is done here. Connectivity retries are immediate; without
+    ''' a WorkItem they are counted, and the error is rethrown after ten.
     ''' </summary>
     Public Function SaveRosterFamilyIds(ByVal clinicId As Guid, ByVal entity As FamilyRosterDatasetEntity) As FamilyRosterDatasetEntity Implements IClinicProxyService.SaveRosterFamilyIds
         Dim result As New FamilyRosterDatasetEntity
@@ -1488,6 +1496,13 @@ Public Class ClinicProxyService
             Dim answer As MsgBoxResult = ReThrowException(ex)
             If Not answer.Equals(Nothing) Then
                 If answer.Equals(MsgBoxResult.Retry) Then
+                    If _workitem Is Nothing Then
+                        _timesTried += 1
+                        If _timesTried > 10 Then
+                            _timesTried = 0
+                            Throw
+                        End If
+                    End If
                     result = SaveRosterFamilyIds(clinicId, entity)
                 Else
                     CloseApplication()
@@ -1565,6 +1580,13 @@ Public Class ClinicProxyService
             Dim answer As MsgBoxResult = ReThrowException(ex)
             If Not answer.Equals(Nothing) Then
                 If answer.Equals(MsgBoxResult.Retry) Then
+                    If _workitem Is Nothing Then
+                        _timesTried += 1
+                        If _timesTried > 10 Then
+                            _timesTried = 0
+                            Throw
+                        End If
+                    End If
                     result = SaveRosterMemberIds(clinicId, entity)
                 Else
                     CloseApplication()
@@ -1971,7 +1993,7 @@ Public Class ClinicProxyService
 
     ''' <summary>
     ''' Calls the service's SaveManualFI operation and returns nothing. Connectivity retries are
-    ''' immediate and uncounted.
+    ''' immediate; without a WorkItem they are counted, and the error is rethrown after ten.
     ''' </summary>
     Public Sub ManualFIUpdate(ByVal entity As ManualFIDataSetEntity) Implements IClinicProxyService.ManualFIUpdate
         Dim client As New ClinicServicesDataServiceClient(_endPoint)
@@ -2041,6 +2063,13 @@ Public Class ClinicProxyService
             Dim answer As MsgBoxResult = ReThrowException(ex)
             If Not answer.Equals(Nothing) Then
                 If answer.Equals(MsgBoxResult.Retry) Then
+                    If _workitem Is Nothing Then
+                        _timesTried += 1
+                        If _timesTried > 10 Then
+                            _timesTried = 0
+                            Throw
+                        End If
+                    End If
                     ManualFIUpdate(entity)
                 Else
                     CloseApplication()
