@@ -1803,7 +1803,7 @@ Public Class ClinicProxyService
 
     ''' <summary>
     ''' Saves a certification snapshot with the same stamping as SaveBenefitFamily. Without a
-    ''' WorkItem, running out of retries ends the process instead of rethrowing. Cancel closes the
+    ''' WorkItem, running out of retries rethrows, as in SaveBenefitFamily. Cancel closes the
     ''' application without checking for a WorkItem.
     ''' </summary>
     Public Function SaveCertificationSnapshot(ByVal entity As CertificationSnapshotDataSetEntity) As CertificationSnapshotDataSetEntity Implements IClinicProxyService.SaveCertificationSnapshot
@@ -1878,9 +1878,7 @@ Public Class ClinicProxyService
                         _timesTried += 1
                         If _timesTried > 10 Then
                             _timesTried = 0
-                            ' Unlike SaveBenefitFamily and SaveEBTCard, exceeding ten retries here
-                            ' calls CloseApplication, so the caller never sees the error.
-                            CloseApplication()
+                            Throw
                         End If
                         ' A 60-second wait before each counted retry, as in SaveBenefitFamily.
                         System.Threading.Thread.Sleep(60000)
