@@ -7,7 +7,7 @@ Imports TALMEBEX.Services.ClinicServices.BusinessObjects
 Imports Example
 Imports Xunit
 
-''' <summary>Job 1, loading the module, and the failure rules every job rests on.</summary>
+''' <summary>Loading the module, and the failure rules every call rests on.</summary>
 <Collection("service")>
 Public Class ModuleTests
 

@@ -4,9 +4,9 @@ Imports TALMEBEX.ClinicProxyService
 Imports TALMEBEX.Services.ClinicServices.BusinessObjects
 Imports Xunit
 
-''' <summary>One test a job (jobs 2 to 19 of the plan), each through the module as the shell loads it.</summary>
+''' <summary>A test for each group of the proxy's operations, each through the module as the shell loads it.</summary>
 <Collection("service")>
-Public Class JobTests
+Public Class ClinicProxyServiceTests
 
     Private ReadOnly _proxy As IClinicProxyService = LoadModule()
     Private ReadOnly _service As ServiceFixture
