@@ -10,7 +10,7 @@ Namespace Global.TALMEBEX.ClinicProxyService
     Public Interface IClinicProxyService
 
 
-#Region "Family Methods Methods"
+#Region "Family Methods"
 
 #Region "Get Methods"
         ''' <summary>
